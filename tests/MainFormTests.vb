@@ -63,4 +63,16 @@ Public Class MainFormTests
         Assert.Equal("No Description available.", form.TextBox1.Text)
     End Sub
 
+    <Fact>
+    Public Sub RefreshReloadsTheCheckedLeague()
+        form.rbNBA.PerformClick()
+        form.ListBox1.DataSource = Nothing
+        form.Label1.Text = ""
+
+        form.Button1.PerformClick()
+
+        Assert.Equal("Viewing 7 articles.", form.Label1.Text)
+        Assert.Equal("Fantasy preview for the point guards", form.ListBox1.GetItemText(form.ListBox1.Items(0)))
+    End Sub
+
 End Class
